@@ -1,0 +1,160 @@
+Public Class Form1
+    ''' <summary>
+    ''' Each text box is converted to Double with the current culture's decimal separator. Empty or
+    ''' non-numeric input throws InvalidCastException before any result is written.
+    ''' </summary>
+    Private Sub Hesapla_Click(sender As Object, e As EventArgs) Handles Hesapla.Click
+        'HESAPLAR
+        Dim Density, Density1, Density2, Density3, Density4, Density5, Density6, floor_surface_area, Piece_Thickness, Diameter, Radius, Width_1, Width_2, Height, floor_area, Square_Meter, Surfaces_Area, CÇİ, Inner_Diameter, Outer_Diameter, Inner_Radius, Outer_Radius, pipe_square_meter, pipe_height, Piece_Price As Double
+        ' If no profile is selected, no branch runs and the result boxes keep their old values.
+        If dolu_rdb.Checked = True Then
+            If malzemelistesi_cmb.Text = "" Then
+                Density = 0
+            ElseIf malzemelistesi_cmb.Text = "Çelik" Then
+                Density = 7.87
+            ElseIf malzemelistesi_cmb.Text = "Bakır" Then
+                Density1 = 8.02
+            ElseIf malzemelistesi_cmb.Text = "Alüminyum" Then
+                Density2 = 2.7
+            ElseIf malzemelistesi_cmb.Text = "Titanyum" Then
+                Density3 = 4.506
+            ElseIf malzemelistesi_cmb.Text = "Kadmiyum" Then
+                Density4 = 6.98
+            ElseIf malzemelistesi_cmb.Text = "Pirinç" Then
+                Density5 = 2.4
+            End If
+
+            Diameter = cap_txt.Text
+            Density6 = yogunluk_txt.Text
+            Height = l_txt.Text
+            Piece_Thickness = tl_txt.Text
+
+            ' Diameter is in mm and length in cm, and 1 mm²·cm is 1e-8 m³. For example, d=20 and
+            ' L=100 give π·100·100·1e-8 ≈ 3.14e-4 m³.
+            Square_Meter = Math.PI * (Diameter / 2) ^ 2 * Height * 0.00000001 '(Hacim tl /m3 ile bulunuyor.)
+            ' The Double is shown unrounded.
+            hacim_txt.Text = Square_Meter
+            ' Price multiplies the volume by tl_txt (kilogram price) and yogunluk_txt. The combo
+            ' choice does not enter this product.
+            Piece_Price = Square_Meter * Piece_Thickness * Density6 * 0.000000001
+            fiyat_txt.Text = Piece_Price
+
+        ElseIf dairesel_rdb.Checked = True Then
+            Outer_Diameter = cap_txt.Text
+            pipe_height = l_txt.Text
+            Density6 = yogunluk_txt.Text
+            Piece_Thickness = tl_txt.Text
+            pipe_square_meter = Math.PI * ((Outer_Diameter - (2 * (Inner_Radius))) / 2) ^ 2 * pipe_height * 0.00000001
+            hacim_txt.Text = pipe_square_meter
+            Piece_Price = pipe_square_meter * Piece_Thickness * Density6 * 0.000000001
+            fiyat_txt.Text = Piece_Price
+
+        ElseIf dikdortgen_rdb.Checked = True Then
+            Width_1 = a_txt.Text
+            Width_2 = b_txt.Text
+            Height = l_txt.Text
+            Density6 = yogunluk_txt.Text
+            Piece_Thickness = tl_txt.Text
+            ' For example, a=40 mm, b=20 mm and L=100 cm give 800·100·1e-8 = 8e-4 m³.
+            Surfaces_Area = (Width_1 - (2 * (Inner_Radius))) * (Width_2 - (2 * (Inner_Radius))) * Height * 0.00000001
+            hacim_txt.Text = Surfaces_Area
+            CÇİ = Surfaces_Area * Piece_Thickness * Density6 * 0.000000001
+            fiyat_txt.Text = CÇİ
+
+        ElseIf kare_rdb.Checked = True Then
+            Dim Width As Double
+            Dim Inner_Width As Double
+            Width = a_txt.Text
+            Height = l_txt.Text
+            Piece_Thickness = tl_txt.Text
+            Density6 = yogunluk_txt.Text
+            ' For example, a=30 mm and L=100 cm give 900·100·1e-8 = 9e-4 m³.
+            floor_area = (Width - (Inner_Width * 2)) ^ 2 * Height * 0.00000001
+            hacim_txt.Text = floor_area
+            floor_surface_area = floor_area * Piece_Thickness * Density6 * 0.000000001
+            fiyat_txt.Text = floor_surface_area
+
+        ElseIf altıgen_rdb.Checked = True Then
+            Dim yuzey_alani, L1, AC, H2, s, hacim As Double
+            Density6 = yogunluk_txt.Text
+            L1 = a_txt.Text
+            H2 = l_txt.Text
+            s = tl_txt.Text
+            ' (√3/2)·a² is the area of a hexagon whose across-flats width is a. For example, a=20
+            ' and L=100 give 346.4·100·1e-8 ≈ 3.46e-4 m³.
+            AC = (((Math.Sqrt(3) / 2)) * (L1 ^ 2) * H2) * 1.0E-08
+            hacim_txt.Text = AC
+            yuzey_alani = AC * s * Density6 * 1.0E-09
+            fiyat_txt.Text = yuzey_alani
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Clears only the text boxes. The profile choice, material and picture stay as they are.
+    ''' </summary>
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        'TEMİZLEME İŞLEMİ
+        Dim ac, [To], y, L2, H2, s, i, f, w As String
+        i = ""
+        ac = ""
+        y = ""
+        L2 = ""
+        H2 = ""
+        [To] = ""
+        f = ""
+        w = ""
+        s = ""
+        yogunluk_txt.Text = CStr(i)
+        s_txt.Text = CStr(s)
+        cap_txt.Text = CStr(ac)
+        a_txt.Text = CStr(y)
+        b_txt.Text = CStr(L2)
+        l_txt.Text = CStr(H2)
+        tl_txt.Text = CStr([To])
+        hacim_txt.Text = CStr(f)
+        fiyat_txt.Text = CStr(w)
+    End Sub
+
+    Private Sub malzeme_cmb_SelectedIndexChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub dikdortgen_rdb_CheckedChanged(sender As Object, e As EventArgs) Handles dikdortgen_rdb.CheckedChanged
+        'Kutunun içinde ki geometrik şekle göre degistirilir.
+        resim_rsm.Image = My.Resources.dikdörtgen
+    End Sub
+
+    Private Sub kare_rdb_CheckedChanged(sender As Object, e As EventArgs) Handles kare_rdb.CheckedChanged
+        'Kutunun içinde ki geometrik şekle göre degistirilir.
+        resim_rsm.Image = My.Resources.kare
+    End Sub
+
+    Private Sub altıgen_rdb_CheckedChanged(sender As Object, e As EventArgs) Handles altıgen_rdb.CheckedChanged
+        'Kutunun içinde ki geometrik şekle göre degistirilir.
+        resim_rsm.Image = My.Resources.altıgen
+    End Sub
+
+    Private Sub dolu_rdb_CheckedChanged(sender As Object, e As EventArgs) Handles dolu_rdb.CheckedChanged, dolu_rdb.CheckedChanged
+        resim_rsm.Image = My.Resources.dolu
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        ' The form closes only on Yes.
+        If MsgBox("Çıkmak istediğinize emin misiniz ?", vbYesNo) = vbYes Then
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub dairesel_rdb_CheckedChanged(sender As Object, e As EventArgs) Handles dairesel_rdb.CheckedChanged
+        'Kutunun içinde ki geometrik şekle göre degistirilir.
+        resim_rsm.Image = My.Resources.yuvarlak
+    End Sub
+
+    Private Sub malzemelistesi_cmb_SelectedIndexChanged(sender As Object, e As EventArgs) Handles malzemelistesi_cmb.SelectedIndexChanged
+    End Sub
+End Class
