@@ -1,0 +1,111 @@
+Public Class Form1Tests
+
+    Private Shared Function ShownForm() As Form1
+        Dim f As New Form1()
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub MainWindowOpensWithProfilesMaterialsAndPicture()
+        Using f = ShownForm()
+            Assert.Equal("Telmeren® Material Calculation Program", f.Text)
+            Assert.Equal(5, f.Controls.OfType(Of RadioButton)().Count())
+            Assert.Equal(7, f.malzemelistesi_cmb.Items.Count)
+            Assert.NotNull(f.resim_rsm.Image)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EachProfileShowsItsOwnPicture()
+        Using f = ShownForm()
+            ' The blank placeholders differ in width, so the size tells which resource is shown.
+            Dim cases = {(f.dolu_rdb, Telmeren.My.Resources.dolu), (f.kare_rdb, Telmeren.My.Resources.kare),
+                         (f.dikdortgen_rdb, Telmeren.My.Resources.dikdörtgen), (f.altıgen_rdb, Telmeren.My.Resources.altıgen),
+                         (f.dairesel_rdb, Telmeren.My.Resources.yuvarlak)}
+            For Each c In cases
+                c.Item1.Checked = True
+                Assert.Equal(c.Item2.Size, f.resim_rsm.Image.Size)
+            Next
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("dolu_rdb", "20", "", "", 0.000314159)>
+    <InlineData("dairesel_rdb", "20", "", "", 0.000314159)>
+    <InlineData("dikdortgen_rdb", "", "40", "20", 0.0008)>
+    <InlineData("kare_rdb", "", "30", "", 0.0009)>
+    <InlineData("altıgen_rdb", "", "20", "", 0.000346410)>
+    Public Sub HesaplaGivesVolumeAndPrice(profile As String, d As String, a As String, b As String, volume As Double)
+        Using f = ShownForm()
+            CType(f.Controls(profile), RadioButton).Checked = True
+            f.cap_txt.Text = d
+            f.a_txt.Text = a
+            f.b_txt.Text = b
+            f.l_txt.Text = "100"
+            f.tl_txt.Text = "50"
+            f.yogunluk_txt.Text = "8"
+            f.Hesapla.PerformClick()
+            Assert.Equal(volume, CDbl(f.hacim_txt.Text), 9)
+            Assert.Equal(volume * 400 * 0.000000001, CDbl(f.fiyat_txt.Text), 15)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HesaplaWritesNothingOnEmptyFieldOrWithNoProfile()
+        Using f = ShownForm()
+            f.dolu_rdb.Checked = True
+            Assert.Throws(Of InvalidCastException)(Sub() f.Hesapla.PerformClick())
+            Assert.Equal("", f.hacim_txt.Text)
+            Assert.Equal("", f.fiyat_txt.Text)
+
+            f.dolu_rdb.Checked = False
+            f.cap_txt.Text = "20"
+            f.l_txt.Text = "100"
+            f.tl_txt.Text = "50"
+            f.yogunluk_txt.Text = "8"
+            f.hacim_txt.Text = "eski"
+            f.fiyat_txt.Text = "eski"
+            f.Hesapla.PerformClick()
+            Assert.Equal("eski", f.hacim_txt.Text)
+            Assert.Equal("eski", f.fiyat_txt.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TemizleClearsTextBoxesOnly()
+        Using f = ShownForm()
+            f.kare_rdb.Checked = True
+            f.malzemelistesi_cmb.Text = "Bakır"
+            Dim picture = f.resim_rsm.Image
+            Dim boxes = {f.yogunluk_txt, f.s_txt, f.cap_txt, f.a_txt, f.b_txt, f.l_txt, f.tl_txt, f.hacim_txt, f.fiyat_txt}
+            For Each t In boxes
+                t.Text = "5"
+            Next
+            f.Button2.PerformClick()
+            Assert.All(boxes, Sub(t) Assert.Equal("", t.Text))
+            Assert.True(f.kare_rdb.Checked)
+            Assert.Equal("Bakır", f.malzemelistesi_cmb.Text)
+            Assert.Same(picture, f.resim_rsm.Image)
+        End Using
+    End Sub
+
+    <Theory>
+    <InlineData("No", False)>
+    <InlineData("Yes", True)>
+    Public Sub CikisClosesOnlyOnYes(answer As String, closed As Boolean)
+        Using f = ShownForm()
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each button In Application.OpenForms.Cast(Of Form)().SelectMany(Function(o) o.Controls.OfType(Of Button)()).Where(Function(x) x.Text = answer).ToList()
+                                           t.Stop()
+                                           button.PerformClick()
+                                       Next
+                                   End Sub
+                t.Start()
+                f.Button3.PerformClick()
+            End Using
+            Assert.Equal(closed, f.IsDisposed)
+        End Using
+    End Sub
+End Class
