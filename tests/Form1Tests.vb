@@ -60,10 +60,6 @@ Public Class Form1Tests
             Assert.Equal("", f.fiyat_txt.Text)
 
             f.dolu_rdb.Checked = False
-            f.cap_txt.Text = "20"
-            f.l_txt.Text = "100"
-            f.tl_txt.Text = "50"
-            f.yogunluk_txt.Text = "8"
             f.hacim_txt.Text = "eski"
             f.fiyat_txt.Text = "eski"
             f.Hesapla.PerformClick()
