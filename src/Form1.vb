@@ -1,11 +1,12 @@
 Public Class Form1
     ''' <summary>
     ''' Each text box is converted to Double with the current culture's decimal separator. Empty or
-    ''' non-numeric input throws InvalidCastException before any result is written.
+    ''' non-numeric input shows a message, and no result is written.
     ''' </summary>
     Private Sub Hesapla_Click(sender As Object, e As EventArgs) Handles Hesapla.Click
         'HESAPLAR
         Dim Density, Density1, Density2, Density3, Density4, Density5, Density6, floor_surface_area, Piece_Thickness, Diameter, Radius, Width_1, Width_2, Height, floor_area, Square_Meter, Surfaces_Area, CÇİ, Inner_Diameter, Outer_Diameter, Inner_Radius, Outer_Radius, pipe_square_meter, pipe_height, Piece_Price As Double
+        On Error GoTo GecersizDeger
         ' If no profile is selected, no branch runs and the result boxes keep their old values.
         If dolu_rdb.Checked = True Then
             If malzemelistesi_cmb.Text = "" Then
@@ -34,9 +35,9 @@ Public Class Form1
             Square_Meter = Math.PI * (Diameter / 2) ^ 2 * Height * 0.00000001 '(Hacim tl /m3 ile bulunuyor.)
             ' The Double is shown unrounded.
             hacim_txt.Text = Square_Meter
-            ' Price multiplies the volume by tl_txt (kilogram price) and yogunluk_txt. The combo
-            ' choice does not enter this product.
-            Piece_Price = Square_Meter * Piece_Thickness * Density6 * 0.000000001
+            ' Price is the mass in kg (volume in m³ × yogunluk_txt in g/cm³ × 1000) times tl_txt, the
+            ' kilogram price. The combo choice does not enter this product.
+            Piece_Price = Square_Meter * Piece_Thickness * Density6 * 1000
             fiyat_txt.Text = Piece_Price
 
         ElseIf dairesel_rdb.Checked = True Then
@@ -44,9 +45,10 @@ Public Class Form1
             pipe_height = l_txt.Text
             Density6 = yogunluk_txt.Text
             Piece_Thickness = tl_txt.Text
-            pipe_square_meter = Math.PI * ((Outer_Diameter - (2 * (Inner_Radius))) / 2) ^ 2 * pipe_height * 0.00000001
+            Inner_Radius = s_txt.Text
+            pipe_square_meter = Math.PI * ((Outer_Diameter / 2) ^ 2 - ((Outer_Diameter - (2 * (Inner_Radius))) / 2) ^ 2) * pipe_height * 0.00000001
             hacim_txt.Text = pipe_square_meter
-            Piece_Price = pipe_square_meter * Piece_Thickness * Density6 * 0.000000001
+            Piece_Price = pipe_square_meter * Piece_Thickness * Density6 * 1000
             fiyat_txt.Text = Piece_Price
 
         ElseIf dikdortgen_rdb.Checked = True Then
@@ -55,10 +57,11 @@ Public Class Form1
             Height = l_txt.Text
             Density6 = yogunluk_txt.Text
             Piece_Thickness = tl_txt.Text
-            ' For example, a=40 mm, b=20 mm and L=100 cm give 800·100·1e-8 = 8e-4 m³.
-            Surfaces_Area = (Width_1 - (2 * (Inner_Radius))) * (Width_2 - (2 * (Inner_Radius))) * Height * 0.00000001
+            Inner_Radius = s_txt.Text
+            ' For example, a=40 mm, b=20 mm, s=2 mm and L=100 cm give (800-576)·100·1e-8 = 2.24e-4 m³.
+            Surfaces_Area = (Width_1 * Width_2 - (Width_1 - (2 * (Inner_Radius))) * (Width_2 - (2 * (Inner_Radius)))) * Height * 0.00000001
             hacim_txt.Text = Surfaces_Area
-            CÇİ = Surfaces_Area * Piece_Thickness * Density6 * 0.000000001
+            CÇİ = Surfaces_Area * Piece_Thickness * Density6 * 1000
             fiyat_txt.Text = CÇİ
 
         ElseIf kare_rdb.Checked = True Then
@@ -68,10 +71,11 @@ Public Class Form1
             Height = l_txt.Text
             Piece_Thickness = tl_txt.Text
             Density6 = yogunluk_txt.Text
-            ' For example, a=30 mm and L=100 cm give 900·100·1e-8 = 9e-4 m³.
-            floor_area = (Width - (Inner_Width * 2)) ^ 2 * Height * 0.00000001
+            Inner_Width = s_txt.Text
+            ' For example, a=30 mm, s=2 mm and L=100 cm give (900-676)·100·1e-8 = 2.24e-4 m³.
+            floor_area = (Width ^ 2 - (Width - (Inner_Width * 2)) ^ 2) * Height * 0.00000001
             hacim_txt.Text = floor_area
-            floor_surface_area = floor_area * Piece_Thickness * Density6 * 0.000000001
+            floor_surface_area = floor_area * Piece_Thickness * Density6 * 1000
             fiyat_txt.Text = floor_surface_area
 
         ElseIf altıgen_rdb.Checked = True Then
@@ -84,11 +88,14 @@ Public Class Form1
             ' and L=100 give 346.4·100·1e-8 ≈ 3.46e-4 m³.
             AC = (((Math.Sqrt(3) / 2)) * (L1 ^ 2) * H2) * 1.0E-08
             hacim_txt.Text = AC
-            yuzey_alani = AC * s * Density6 * 1.0E-09
+            yuzey_alani = AC * s * Density6 * 1000
             fiyat_txt.Text = yuzey_alani
 
         End If
+        Exit Sub
 
+GecersizDeger:
+        MsgBox("Lütfen değerleri sayı olarak giriniz.")
     End Sub
 
     ''' <summary>

@@ -6,6 +6,23 @@ Public Class Form1Tests
         Return f
     End Function
 
+    ' Runs the action and clicks the message box button with this text once the box is open.
+    Private Shared Function Answering(answer As String, action As Action) As Boolean
+        Dim answered = False
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each button In Application.OpenForms.Cast(Of Form)().SelectMany(Function(o) o.Controls.OfType(Of Button)()).Where(Function(x) x.Text = answer).ToList()
+                                       t.Stop()
+                                       answered = True
+                                       button.PerformClick()
+                                   Next
+                               End Sub
+            t.Start()
+            action()
+        End Using
+        Return answered
+    End Function
+
     <Fact>
     Public Sub MainWindowOpensWithProfilesMaterialsAndPicture()
         Using f = ShownForm()
@@ -32,9 +49,9 @@ Public Class Form1Tests
 
     <Theory>
     <InlineData("dolu_rdb", "20", "", "", 0.000314159)>
-    <InlineData("dairesel_rdb", "20", "", "", 0.000314159)>
-    <InlineData("dikdortgen_rdb", "", "40", "20", 0.0008)>
-    <InlineData("kare_rdb", "", "30", "", 0.0009)>
+    <InlineData("dairesel_rdb", "20", "", "", 0.000113097)>
+    <InlineData("dikdortgen_rdb", "", "40", "20", 0.000224)>
+    <InlineData("kare_rdb", "", "30", "", 0.000224)>
     <InlineData("altıgen_rdb", "", "20", "", 0.000346410)>
     Public Sub HesaplaGivesVolumeAndPrice(profile As String, d As String, a As String, b As String, volume As Double)
         Using f = ShownForm()
@@ -43,11 +60,13 @@ Public Class Form1Tests
             f.a_txt.Text = a
             f.b_txt.Text = b
             f.l_txt.Text = "100"
+            f.s_txt.Text = "2"
             f.tl_txt.Text = "50"
             f.yogunluk_txt.Text = "8"
             f.Hesapla.PerformClick()
             Assert.Equal(volume, CDbl(f.hacim_txt.Text), 9)
-            Assert.Equal(volume * 400 * 0.000000001, CDbl(f.fiyat_txt.Text), 15)
+            ' 50 per kg, 8 g/cm³ = 8000 kg/m³.
+            Assert.Equal(CDbl(f.hacim_txt.Text) * 400000, CDbl(f.fiyat_txt.Text), 6)
         End Using
     End Sub
 
@@ -55,7 +74,7 @@ Public Class Form1Tests
     Public Sub HesaplaWritesNothingOnEmptyFieldOrWithNoProfile()
         Using f = ShownForm()
             f.dolu_rdb.Checked = True
-            Assert.Throws(Of InvalidCastException)(Sub() f.Hesapla.PerformClick())
+            Assert.True(Answering("OK", Sub() f.Hesapla.PerformClick()))
             Assert.Equal("", f.hacim_txt.Text)
             Assert.Equal("", f.fiyat_txt.Text)
 
@@ -91,16 +110,7 @@ Public Class Form1Tests
     <InlineData("Yes", True)>
     Public Sub CikisClosesOnlyOnYes(answer As String, closed As Boolean)
         Using f = ShownForm()
-            Using t As New Timer With {.Interval = 200}
-                AddHandler t.Tick, Sub()
-                                       For Each button In Application.OpenForms.Cast(Of Form)().SelectMany(Function(o) o.Controls.OfType(Of Button)()).Where(Function(x) x.Text = answer).ToList()
-                                           t.Stop()
-                                           button.PerformClick()
-                                       Next
-                                   End Sub
-                t.Start()
-                f.Button3.PerformClick()
-            End Using
+            Answering(answer, Sub() f.Button3.PerformClick())
             Assert.Equal(closed, f.IsDisposed)
         End Using
     End Sub
