@@ -5,7 +5,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Hesapla_Click(sender As Object, e As EventArgs) Handles Hesapla.Click
         'HESAPLAR
-        Dim Density, Density1, Density2, Density3, Density4, Density5, Density6, floor_surface_area, Piece_Thickness, Diameter, Radius, Width_1, Width_2, Height, floor_area, Square_Meter, Surfaces_Area, CÇİ, Inner_Diameter, Outer_Diameter, Inner_Radius, Outer_Radius, pipe_square_meter, pipe_height, Piece_Price As Double
+        Dim Density, Density1, Density2, Density3, Density4, Density5, Density6, Kilogram_Price, Diameter, Width_1, Width_2, Height, Volume, Outer_Diameter, Wall_Thickness, pipe_height, Piece_Price As Double
         On Error GoTo GecersizDeger
         ' If no profile is selected, no branch runs and the result boxes keep their old values.
         If dolu_rdb.Checked = True Then
@@ -28,27 +28,27 @@ Public Class Form1
             Diameter = cap_txt.Text
             Density6 = yogunluk_txt.Text
             Height = l_txt.Text
-            Piece_Thickness = tl_txt.Text
+            Kilogram_Price = tl_txt.Text
 
             ' Diameter is in mm and length in cm, and 1 mm²·cm is 1e-8 m³. For example, d=20 and
             ' L=100 give π·100·100·1e-8 ≈ 3.14e-4 m³.
-            Square_Meter = Math.PI * (Diameter / 2) ^ 2 * Height * 0.00000001 '(Hacim tl /m3 ile bulunuyor.)
+            Volume = Math.PI * (Diameter / 2) ^ 2 * Height * 0.00000001 '(Hacim tl /m3 ile bulunuyor.)
             ' The Double is shown unrounded.
-            hacim_txt.Text = Square_Meter
+            hacim_txt.Text = Volume
             ' Price is the mass in kg (volume in m³ × yogunluk_txt in g/cm³ × 1000) times tl_txt, the
             ' kilogram price. The combo choice does not enter this product.
-            Piece_Price = Square_Meter * Piece_Thickness * Density6 * 1000
+            Piece_Price = Volume * Kilogram_Price * Density6 * 1000
             fiyat_txt.Text = Piece_Price
 
         ElseIf dairesel_rdb.Checked = True Then
             Outer_Diameter = cap_txt.Text
             pipe_height = l_txt.Text
             Density6 = yogunluk_txt.Text
-            Piece_Thickness = tl_txt.Text
-            Inner_Radius = s_txt.Text
-            pipe_square_meter = Math.PI * ((Outer_Diameter / 2) ^ 2 - ((Outer_Diameter - (2 * (Inner_Radius))) / 2) ^ 2) * pipe_height * 0.00000001
-            hacim_txt.Text = pipe_square_meter
-            Piece_Price = pipe_square_meter * Piece_Thickness * Density6 * 1000
+            Kilogram_Price = tl_txt.Text
+            Wall_Thickness = s_txt.Text
+            Volume = Math.PI * ((Outer_Diameter / 2) ^ 2 - ((Outer_Diameter - (2 * (Wall_Thickness))) / 2) ^ 2) * pipe_height * 0.00000001
+            hacim_txt.Text = Volume
+            Piece_Price = Volume * Kilogram_Price * Density6 * 1000
             fiyat_txt.Text = Piece_Price
 
         ElseIf dikdortgen_rdb.Checked = True Then
@@ -56,40 +56,39 @@ Public Class Form1
             Width_2 = b_txt.Text
             Height = l_txt.Text
             Density6 = yogunluk_txt.Text
-            Piece_Thickness = tl_txt.Text
-            Inner_Radius = s_txt.Text
+            Kilogram_Price = tl_txt.Text
+            Wall_Thickness = s_txt.Text
             ' For example, a=40 mm, b=20 mm, s=2 mm and L=100 cm give (800-576)·100·1e-8 = 2.24e-4 m³.
-            Surfaces_Area = (Width_1 * Width_2 - (Width_1 - (2 * (Inner_Radius))) * (Width_2 - (2 * (Inner_Radius)))) * Height * 0.00000001
-            hacim_txt.Text = Surfaces_Area
-            CÇİ = Surfaces_Area * Piece_Thickness * Density6 * 1000
-            fiyat_txt.Text = CÇİ
+            Volume = (Width_1 * Width_2 - (Width_1 - (2 * (Wall_Thickness))) * (Width_2 - (2 * (Wall_Thickness)))) * Height * 0.00000001
+            hacim_txt.Text = Volume
+            Piece_Price = Volume * Kilogram_Price * Density6 * 1000
+            fiyat_txt.Text = Piece_Price
 
         ElseIf kare_rdb.Checked = True Then
             Dim Width As Double
-            Dim Inner_Width As Double
             Width = a_txt.Text
             Height = l_txt.Text
-            Piece_Thickness = tl_txt.Text
+            Kilogram_Price = tl_txt.Text
             Density6 = yogunluk_txt.Text
-            Inner_Width = s_txt.Text
+            Wall_Thickness = s_txt.Text
             ' For example, a=30 mm, s=2 mm and L=100 cm give (900-676)·100·1e-8 = 2.24e-4 m³.
-            floor_area = (Width ^ 2 - (Width - (Inner_Width * 2)) ^ 2) * Height * 0.00000001
-            hacim_txt.Text = floor_area
-            floor_surface_area = floor_area * Piece_Thickness * Density6 * 1000
-            fiyat_txt.Text = floor_surface_area
+            Volume = (Width ^ 2 - (Width - (Wall_Thickness * 2)) ^ 2) * Height * 0.00000001
+            hacim_txt.Text = Volume
+            Piece_Price = Volume * Kilogram_Price * Density6 * 1000
+            fiyat_txt.Text = Piece_Price
 
         ElseIf altıgen_rdb.Checked = True Then
-            Dim yuzey_alani, L1, AC, H2, s, hacim As Double
+            Dim Width As Double
             Density6 = yogunluk_txt.Text
-            L1 = a_txt.Text
-            H2 = l_txt.Text
-            s = tl_txt.Text
+            Width = a_txt.Text
+            Height = l_txt.Text
+            Kilogram_Price = tl_txt.Text
             ' (√3/2)·a² is the area of a hexagon whose across-flats width is a. For example, a=20
             ' and L=100 give 346.4·100·1e-8 ≈ 3.46e-4 m³.
-            AC = (((Math.Sqrt(3) / 2)) * (L1 ^ 2) * H2) * 1.0E-08
-            hacim_txt.Text = AC
-            yuzey_alani = AC * s * Density6 * 1000
-            fiyat_txt.Text = yuzey_alani
+            Volume = (((Math.Sqrt(3) / 2)) * (Width ^ 2) * Height) * 1.0E-08
+            hacim_txt.Text = Volume
+            Piece_Price = Volume * Kilogram_Price * Density6 * 1000
+            fiyat_txt.Text = Piece_Price
 
         End If
         Exit Sub
