@@ -102,25 +102,15 @@ GecersizDeger:
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         'TEMİZLEME İŞLEMİ
-        Dim ac, [To], y, L2, H2, s, i, f, w As String
-        i = ""
-        ac = ""
-        y = ""
-        L2 = ""
-        H2 = ""
-        [To] = ""
-        f = ""
-        w = ""
-        s = ""
-        yogunluk_txt.Text = CStr(i)
-        s_txt.Text = CStr(s)
-        cap_txt.Text = CStr(ac)
-        a_txt.Text = CStr(y)
-        b_txt.Text = CStr(L2)
-        l_txt.Text = CStr(H2)
-        tl_txt.Text = CStr([To])
-        hacim_txt.Text = CStr(f)
-        fiyat_txt.Text = CStr(w)
+        yogunluk_txt.Text = ""
+        s_txt.Text = ""
+        cap_txt.Text = ""
+        a_txt.Text = ""
+        b_txt.Text = ""
+        l_txt.Text = ""
+        tl_txt.Text = ""
+        hacim_txt.Text = ""
+        fiyat_txt.Text = ""
     End Sub
 
     Private Sub malzeme_cmb_SelectedIndexChanged(sender As Object, e As EventArgs)
