@@ -135,7 +135,7 @@ GecersizDeger:
         resim_rsm.Image = My.Resources.altıgen
     End Sub
 
-    Private Sub dolu_rdb_CheckedChanged(sender As Object, e As EventArgs) Handles dolu_rdb.CheckedChanged, dolu_rdb.CheckedChanged
+    Private Sub dolu_rdb_CheckedChanged(sender As Object, e As EventArgs) Handles dolu_rdb.CheckedChanged
         resim_rsm.Image = My.Resources.dolu
     End Sub
 
