@@ -35,8 +35,8 @@ Public Class Form1
             Volume = Math.PI * (Diameter / 2) ^ 2 * Height * 0.00000001 '(Hacim tl /m3 ile bulunuyor.)
             ' The Double is shown unrounded.
             hacim_txt.Text = Volume
-            ' Price is the mass in kg (volume in m³ × yogunluk_txt in g/cm³ × 1000) times tl_txt, the
-            ' kilogram price. The combo choice does not enter this product.
+            ' Price is the mass in kg (m³ × yogunluk_txt in g/cm³ × 1000) times tl_txt, the kilogram price. The combo
+            ' choice does not enter this product.
             Piece_Price = Volume * Kilogram_Price * Density6 * 1000
             fiyat_txt.Text = Piece_Price
 
